@@ -236,6 +236,11 @@ Namespace DevExpress.XtraEditors
 
     Public Class GroupControl
         Inherits GroupBox
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     Public Class PanelControl
@@ -257,6 +262,11 @@ Namespace DevExpress.XtraEditors
     ''' <summary>Two panels side by side with a splitter between them.</summary>
     Public Class SplitContainerControl
         Inherits Panel
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly mSplitter As New Splitter
         Public ReadOnly Property Panel1 As New SplitGroupPanel
         Public ReadOnly Property Panel2 As New SplitGroupPanel
@@ -393,6 +403,11 @@ Namespace DevExpress.XtraEditors
 
     Public Class CheckedListBoxControl
         Inherits CheckedListBox
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Public Sub New()
             CheckOnClick = True
         End Sub
