@@ -25,12 +25,15 @@ Friend Module Ui
 
     ''' <summary>
     ''' Shows the main form as the program starts it, from default settings, answering the welcome
-    ''' message with "Don't show me this again"; later calls find it open and put back its start page.
+    ''' message with "Don't show me this again"; later calls find it open and clear its towers.
     ''' </summary>
     Friend Function Started() As MainForm
         If Main.Visible Then
-            Main.POSListXtraTabControl.TabPages.Clear()
-            Main.POSListXtraTabControl.TabPages.Add(Main.XtraTabPageForPOSFittings)
+            Dim pages As TabControl.TabPageCollection = Main.POSListXtraTabControl.TabPages
+            While pages.Count > 0 AndAlso pages(0) IsNot Main.XtraTabPageForPOSFittings
+                Main.ClearTowerBarButtonItem.PerformClick()
+            End While
+            If pages.Count = 0 Then pages.Add(Main.XtraTabPageForPOSFittings)
             GeneralFunctions.FileModified = False
             Return Main
         End If
@@ -74,6 +77,53 @@ Friend Module Ui
                             reply(CType(f, T))
                             Return True
                         End Function)
+    End Sub
+
+    ''' <summary>The next file dialog is answered with this path, as typed in its file name box.</summary>
+    Friend Sub AnswerFile(ByVal path As String)
+        Answers.Enqueue(Function(f)
+                            Dim box As ComboBox = Nothing, accept As Button = Nothing
+                            FindFileControls(f, box, accept)
+                            If box Is Nothing OrElse accept Is Nothing Then Return False
+                            box.Text = path
+                            accept.PerformClick()
+                            Return True
+                        End Function)
+    End Sub
+
+    Private Sub FindFileControls(ByVal parent As Control, ByRef box As ComboBox, ByRef accept As Button)
+        For Each child As Control In parent.Controls
+            If TypeOf child Is ComboBox AndAlso CType(child, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then box = CType(child, ComboBox)
+            If TypeOf child Is Button AndAlso (child.Text.Contains("Save") OrElse child.Text.Contains("Open")) Then accept = CType(child, Button)
+            FindFileControls(child, box, accept)
+        Next
+    End Sub
+
+    ''' <summary>Adds a tower as Add a Tower does, answering its hint while it shows.</summary>
+    Friend Function AddTower() As XtraPOSTabPage
+        If Settings.DisplayAddTowerInformation Then Answer(Of MsgBoxForm)(Sub(f) f.CloseMegBoxFormSimpleButton.PerformClick())
+        Main.AddATowerBarButtonItem.PerformClick()
+        Return CType(Main.POSListXtraTabControl.SelectedTabPage, XtraPOSTabPage)
+    End Function
+
+    ''' <summary>Fits a structure to a tower by double-clicking it in the tree.</summary>
+    Friend Sub Fit(ByVal page As XtraPOSTabPage, ByVal structureName As String)
+        SelectStructure(page, structureName)
+        DoubleClick(page.StructuresTreeView)
+    End Sub
+
+    ''' <summary>Selects a structure in the tower's tree.</summary>
+    Friend Sub SelectStructure(ByVal page As XtraPOSTabPage, ByVal structureName As String)
+        For Each category As TreeNode In page.StructuresTreeView.Nodes
+            For Each node As TreeNode In category.Nodes
+                If node.Text = structureName Then page.StructuresTreeView.SelectedNode = node
+            Next
+        Next
+    End Sub
+
+    ''' <summary>Raises a control's DoubleClick as a double click of the mouse does.</summary>
+    Friend Sub DoubleClick(ByVal target As Control)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, New Object() {EventArgs.Empty})
     End Sub
 
     ''' <summary>Lets the forms thread handle its waiting messages.</summary>

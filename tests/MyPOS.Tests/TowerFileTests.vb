@@ -1,0 +1,54 @@
+Public Class TowerFileTests
+    Private Shared Function TempFile(ByVal extension As String) As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & extension)
+    End Function
+
+    <Fact>
+    Public Sub SavedTowersLoadBackWithTheirFittingsAndStatuses()
+        Ui.Run(Sub()
+                   Dim main As MainForm = Ui.Started()
+                   Dim first As XtraPOSTabPage = Ui.AddTower()
+                   first.POSListComboBox.Text = "Caldari Control Tower"
+                   Ui.Fit(first, "Silo")
+                   Ui.Fit(first, "Corporate Hangar Array")
+                   first.FitmentListView.Items(1).Selected = True
+                   first.OnlineOfflineToggleFitmentMenuItem.PerformClick()
+                   Dim second As XtraPOSTabPage = Ui.AddTower()
+                   second.POSLocationTextBox.Text = "Jita IV - Moon 4"
+                   second.SovereigntyComboBox.Text = "Level 2"
+                   Ui.SelectStructure(second, "Ship Maintenance Array")
+                   second.AddTwoItemsToTowerToolStripMenuItem.PerformClick()
+
+                   Dim file As String = TempFile(".pos")
+                   Ui.AnswerFile(file)
+                   If Ui.Settings.DisplaySaveFileInformation Then Ui.Answer(Of MsgBoxForm)(Sub(f) f.CloseMegBoxFormSimpleButton.PerformClick())
+                   main.SaveAllTowersBarButtonItem.PerformClick()
+                   Assert.True(IO.File.Exists(file))
+                   Assert.EndsWith(IO.Path.GetFileName(file), main.Text)
+
+                   main.ClearAllTowersBarButtonItem.PerformClick()
+                   Assert.Equal(0, main.POSListXtraTabControl.TabPages.Count)
+                   Ui.AnswerFile(file)
+                   main.LoadTowersBarButtonItem.PerformClick()
+
+                   Dim pages As TabControl.TabPageCollection = main.POSListXtraTabControl.TabPages
+                   Assert.Equal(2, pages.Count)
+                   Dim loaded As XtraPOSTabPage = CType(pages(0), XtraPOSTabPage)
+                   Assert.Equal("Tower 1", loaded.Text)
+                   Assert.Equal("Caldari Control Tower", loaded.POSListComboBox.Text)
+                   Assert.Equal({"Corporate Hangar Array Online", "Silo Offline"}, Rows(loaded))
+                   loaded = CType(pages(1), XtraPOSTabPage)
+                   Assert.Equal("Jita IV - Moon 4", loaded.POSLocationTextBox.Text)
+                   Assert.Equal("Level 2", loaded.SovereigntyComboBox.Text)
+                   Assert.Equal({"Ship Maintenance Array Online", "Ship Maintenance Array Online"}, Rows(loaded))
+               End Sub)
+    End Sub
+
+    Private Shared Function Rows(ByVal page As XtraPOSTabPage) As String()
+        Dim result As New List(Of String)
+        For Each item As ListViewItem In page.FitmentListView.Items
+            result.Add(item.Text & " " & item.SubItems(3).Text)
+        Next
+        Return result.ToArray()
+    End Function
+End Class
