@@ -44,6 +44,25 @@ Public Class TowerFileTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SaveSingleTowerWritesTheDisplayedTowerOnly()
+        Ui.Run(Sub()
+                   Dim main As MainForm = Ui.Started()
+                   Ui.AddTower()
+                   Dim second As XtraPOSTabPage = Ui.AddTower()
+                   second.POSListComboBox.Text = "Gallente Control Tower"
+                   Dim file As String = TempFile(".pos")
+                   Ui.AnswerFile(file)
+                   If Ui.Settings.DisplaySaveFileInformation Then Ui.Answer(Of MsgBoxForm)(Sub(f) f.CloseMegBoxFormSimpleButton.PerformClick())
+                   main.SaveSingleTowerBarButtonItem.PerformClick()
+                   Dim saved As New Xml.XmlDocument
+                   saved.Load(file)
+                   Assert.Equal(1, saved.SelectNodes("/Towers/Tower").Count)
+                   Assert.Equal("Tower 2", saved.SelectSingleNode("/Towers/Tower/TowerName").InnerText)
+                   Assert.Equal("Gallente Control Tower", saved.SelectSingleNode("/Towers/Tower/Type").InnerText)
+               End Sub)
+    End Sub
+
     Private Shared Function Rows(ByVal page As XtraPOSTabPage) As String()
         Dim result As New List(Of String)
         For Each item As ListViewItem In page.FitmentListView.Items
