@@ -101,6 +101,16 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>The item that the text names, also when the text was set before the items.</summary>
+        Public Shadows Property SelectedIndex As Integer
+            Get
+                Return If(MyBase.SelectedIndex >= 0, MyBase.SelectedIndex, FindStringExact(Text))
+            End Get
+            Set(ByVal value As Integer)
+                MyBase.SelectedIndex = value
+            End Set
+        End Property
+
         ''' <summary>Text that matches an item selects that item.</summary>
         Public Overrides Property Text As String
             Get

@@ -19,6 +19,7 @@ Public Class CloseTests
                    Assert.Contains("<Type>Amarr Control Tower</Type>", IO.File.ReadAllText(file))
 
                    main = Ui.Started()
+                   Assert.Equal("450", main.EUPriceTextBox.Text)
                    Ui.AddTower()
                    Ui.Answer(Of DialogForm)(Sub(f) f.NoSimpleButton.PerformClick())
                    main.Close()

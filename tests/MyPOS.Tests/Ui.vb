@@ -24,8 +24,8 @@ Friend Module Ui
     End Property
 
     ''' <summary>
-    ''' Shows the main form as the program starts it, from default settings, answering the welcome
-    ''' message with "Don't show me this again"; later calls find it open and clear its towers.
+    ''' Shows the main form as the program starts it, the first time from default settings,
+    ''' answering the welcome message with "Don't show me this again"; later calls find it open, clear its towers and set the interval back to one hour.
     ''' </summary>
     Friend Function Started() As MainForm
         If Main.Visible Then
@@ -34,6 +34,9 @@ Friend Module Ui
                 Main.ClearTowerBarButtonItem.PerformClick()
             End While
             If pages.Count = 0 Then pages.Add(Main.XtraTabPageForPOSFittings)
+            Main.IntervalComboBox.Text = "Hours"
+            Main.TimeIntervalNumericUpDown.Value = 1
+            Main.FuelRequirementsTabControl.SelectedTabPage = Main.FuelRequirementsXtraTabPage
             GeneralFunctions.FileModified = False
             Return Main
         End If
@@ -41,13 +44,15 @@ Friend Module Ui
         For Each name As String In {"towers.xml", "fittings.xml", "catagories.xml", "SystemData.txt", "MoonData.txt"}
             IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), IO.Path.Combine(Application.StartupPath, name), True)
         Next
+        If GeneralFunctions.TowersDataset.Tables.Count = 0 Then Settings.Reset()
         GeneralFunctions.TowersDataset = New DataSet
         GeneralFunctions.StructuresDataSet = New DataSet
-        Settings.Reset()
-        Answer(Of MsgBoxForm)(Sub(f)
-                                  f.DontShowMeThisAgainCheckEdit.Checked = True
-                                  f.CloseMegBoxFormSimpleButton.PerformClick()
-                              End Sub)
+        If Settings.DisplayFirstTimeStartMessage Then
+            Answer(Of MsgBoxForm)(Sub(f)
+                                      f.DontShowMeThisAgainCheckEdit.Checked = True
+                                      f.CloseMegBoxFormSimpleButton.PerformClick()
+                                  End Sub)
+        End If
         Main.Show()
         Pump()
         Return Main
@@ -98,6 +103,13 @@ Friend Module Ui
             FindFileControls(child, box, accept)
         Next
     End Sub
+
+    ''' <summary>Closes the main form, answering No to saving changes, and starts it again.</summary>
+    Friend Function Restarted() As MainForm
+        If GeneralFunctions.FileModified Then Answer(Of DialogForm)(Sub(f) f.NoSimpleButton.PerformClick())
+        Main.Close()
+        Return Started()
+    End Function
 
     ''' <summary>Adds a tower as Add a Tower does, answering its hint while it shows.</summary>
     Friend Function AddTower() As XtraPOSTabPage
