@@ -36,6 +36,11 @@ Public Class SpaceBlitzForm
         HandleKey(e.KeyCode)
     End Sub
 
+    ''' <summary>Arrow keys steer the ship instead of moving the focus.</summary>
+    Protected Overrides Function IsInputKey(ByVal keyData As Keys) As Boolean
+        Return True
+    End Function
+
     Friend Sub HandleKey(ByVal key As Keys)
         CountKonamiKey(key)
         Select Case State
