@@ -151,7 +151,7 @@ Partial Public Class MainForm
 
         Try
             ' The key is opened read-only. If the key is missing, Excel counts as not installed.
-            regKey = Registry.ClassesRoot.OpenSubKey("\Excel.Application\CurVer", False)
+            regKey = Registry.ClassesRoot.OpenSubKey("Excel.Application\CurVer", False)
 
             If regKey Is Nothing Then
                 test = 0

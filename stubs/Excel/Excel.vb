@@ -121,11 +121,20 @@ Namespace Microsoft.Office.Interop.Excel
             End Set
         End Property
 
-        Public ReadOnly Property Columns As New Range
+        Public ReadOnly Property Columns As Range
+            Get
+                Return New Range(mApplication)
+            End Get
+        End Property
 
         Public Class Range
-            ''' <summary>The grid fits its columns on its own.</summary>
+            Private ReadOnly mApplication As Application
+            Friend Sub New(ByVal application As Application)
+                mApplication = application
+            End Sub
+            ''' <summary>Widens the shown columns to their contents.</summary>
             Public Sub AutoFit()
+                If mApplication.Grid IsNot Nothing Then mApplication.Grid.AutoResizeColumns()
             End Sub
         End Class
     End Class
