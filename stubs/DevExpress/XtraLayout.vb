@@ -143,7 +143,7 @@ Namespace DevExpress.XtraLayout
             If TextLocation = DevExpress.Utils.Locations.Top Then
                 where = New Point(mControl.Left, mControl.Top - measured.Height - 2)
             Else
-                where = New Point(mControl.Left - Math.Max(TextSize.Width, measured.Width) - TextToControlDistance, mControl.Top + (mControl.Height - measured.Height) \ 2)
+                where = New Point(Math.Max(0, mControl.Left - Math.Max(TextSize.Width, measured.Width) - TextToControlDistance), mControl.Top + (mControl.Height - measured.Height) \ 2)
             End If
             TextRenderer.DrawText(g, Text, layout.Font, where, layout.ForeColor)
         End Sub

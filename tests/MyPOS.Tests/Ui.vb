@@ -5,9 +5,10 @@
 Friend Module Ui
     Private ReadOnly ThreadReady As New Threading.ManualResetEvent(False)
     Private Invoker As Control
-    Private ReadOnly Answers As New Queue(Of Func(Of Form, Boolean))
+    Private ReadOnly Answers As New Queue(Of Func(Of Form, Action))
     Private Unexpected As String
     Private WaitingSince As Date
+    Private Replying As Boolean
 
     ''' <summary>The program's main form, shown once with its data files, as the program starts it.</summary>
     Friend ReadOnly Property Main As MainForm
@@ -77,11 +78,7 @@ Friend Module Ui
 
     ''' <summary>The next window of type T that opens is answered by reply.</summary>
     Friend Sub Answer(Of T As Form)(ByVal reply As Action(Of T))
-        Answers.Enqueue(Function(f)
-                            If Not TypeOf f Is T Then Return False
-                            reply(CType(f, T))
-                            Return True
-                        End Function)
+        Answers.Enqueue(Function(f) If(TypeOf f Is T, Sub() reply(CType(f, T)), Nothing))
     End Sub
 
     ''' <summary>The next file dialog is answered with this path, as typed in its file name box.</summary>
@@ -89,10 +86,11 @@ Friend Module Ui
         Answers.Enqueue(Function(f)
                             Dim box As ComboBox = Nothing, accept As Button = Nothing
                             FindFileControls(f, box, accept)
-                            If box Is Nothing OrElse accept Is Nothing Then Return False
-                            box.Text = path
-                            accept.PerformClick()
-                            Return True
+                            If box Is Nothing OrElse accept Is Nothing Then Return Nothing
+                            Return Sub()
+                                       box.Text = path
+                                       accept.PerformClick()
+                                   End Sub
                         End Function)
     End Sub
 
@@ -166,6 +164,7 @@ Friend Module Ui
 
     ''' <summary>Gives each open modal window to the next answer; one left waiting is closed and reported.</summary>
     Private Sub AnswerWindows(ByVal sender As Object, ByVal e As EventArgs)
+        If Replying Then Return
         Dim modal As Form = Nothing
         For Each f As Form In Application.OpenForms
             If f.Modal AndAlso f.Visible Then modal = f
@@ -174,9 +173,17 @@ Friend Module Ui
             WaitingSince = Date.MaxValue
             Return
         End If
-        If Answers.Count > 0 AndAlso Answers.Peek()(modal) Then
+        Dim reply As Action = If(Answers.Count > 0, Answers.Peek()(modal), Nothing)
+        If reply IsNot Nothing Then
+            ' The answer runs from the message loop, not from this tick, so that the windows it
+            ' opens in turn are answered too.
             Answers.Dequeue()
             WaitingSince = Date.MaxValue
+            Replying = True
+            Invoker.BeginInvoke(Sub()
+                                    Replying = False
+                                    reply()
+                                End Sub)
         ElseIf WaitingSince = Date.MaxValue Then
             WaitingSince = Date.Now
         ElseIf Date.Now - WaitingSince > TimeSpan.FromSeconds(3) Then
