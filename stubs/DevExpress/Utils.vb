@@ -168,6 +168,3 @@ Namespace DevExpress.LookAndFeel
         Public ReadOnly Property LookAndFeel As UserLookAndFeel = UserLookAndFeel.Default
     End Class
 End Namespace
-
-Namespace DevExpress.XtraPrinting
-End Namespace
