@@ -10,7 +10,7 @@ Public Class CloseTests
                    Assert.True(main.Visible)
                    Assert.Equal(450, Ui.Settings.EUPrice)
 
-                   Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pos")
+                   Dim file As String = Ui.TempFile(".pos")
                    Ui.Answer(Of DialogForm)(Sub(f) f.YesSimpleButton.PerformClick())
                    Ui.AnswerFile(file)
                    If Ui.Settings.DisplaySaveFileInformation Then Ui.Answer(Of MsgBoxForm)(Sub(f) f.CloseMegBoxFormSimpleButton.PerformClick())

@@ -1,12 +1,4 @@
 Public Class FittingTests
-    Private Shared Function Rows(ByVal page As XtraPOSTabPage) As String()
-        Dim result As New List(Of String)
-        For Each item As ListViewItem In page.FitmentListView.Items
-            result.Add(item.Text & " " & item.SubItems(3).Text)
-        Next
-        Return result.ToArray()
-    End Function
-
     <Fact>
     Public Sub SetUpATowerTypeLocationSovereigntyAndName()
         Ui.Run(Sub()

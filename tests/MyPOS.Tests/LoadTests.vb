@@ -1,8 +1,4 @@
 Public Class LoadTests
-    Private Shared Function TempFile(ByVal extension As String) As String
-        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & extension)
-    End Function
-
     Private Shared Function Towers(ByVal main As MainForm) As String()
         Dim result As New List(Of String)
         For Each page As TabPage In main.POSListXtraTabControl.TabPages
@@ -12,7 +8,7 @@ Public Class LoadTests
     End Function
 
     Private Shared Function WriteTowers(ByVal ParamArray names() As String) As String
-        Dim file As String = TempFile(".pos")
+        Dim file As String = Ui.TempFile(".pos")
         Dim xml As New Text.StringBuilder("<Towers>")
         For Each name As String In names
             xml.Append("<Tower><TowerID>0</TowerID><TowerName>" & name & "</TowerName><Type>Amarr Control Tower</Type><Location /><Sovereignty>None</Sovereignty><Structures><ItemID>14343</ItemID></Structures><StructureStatus><ItemStatus>Online</ItemStatus></StructureStatus></Tower>")
@@ -77,7 +73,7 @@ Public Class LoadTests
                    Ui.Fit(page, "Moon Harvesting Array")
                    page.FitmentListView.Items(0).Selected = True
                    page.OnlineOfflineToggleFitmentMenuItem.PerformClick()
-                   Dim file As String = TempFile("")
+                   Dim file As String = Ui.TempFile("")
                    Ui.AnswerFile(file)
                    main.SaveTowerFittingBarButtonItem.PerformClick()
                    Assert.True(IO.File.Exists(file & ".pft"))

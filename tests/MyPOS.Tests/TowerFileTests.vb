@@ -1,8 +1,4 @@
 Public Class TowerFileTests
-    Private Shared Function TempFile(ByVal extension As String) As String
-        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & extension)
-    End Function
-
     <Fact>
     Public Sub SavedTowersLoadBackWithTheirFittingsAndStatuses()
         Ui.Run(Sub()
@@ -19,7 +15,7 @@ Public Class TowerFileTests
                    Ui.SelectStructure(second, "Ship Maintenance Array")
                    second.AddTwoItemsToTowerToolStripMenuItem.PerformClick()
 
-                   Dim file As String = TempFile(".pos")
+                   Dim file As String = Ui.TempFile(".pos")
                    Ui.AnswerFile(file)
                    If Ui.Settings.DisplaySaveFileInformation Then Ui.Answer(Of MsgBoxForm)(Sub(f) f.CloseMegBoxFormSimpleButton.PerformClick())
                    main.SaveAllTowersBarButtonItem.PerformClick()
@@ -36,11 +32,11 @@ Public Class TowerFileTests
                    Dim loaded As XtraPOSTabPage = CType(pages(0), XtraPOSTabPage)
                    Assert.Equal("Tower 1", loaded.Text)
                    Assert.Equal("Caldari Control Tower", loaded.POSListComboBox.Text)
-                   Assert.Equal({"Corporate Hangar Array Online", "Silo Offline"}, Rows(loaded))
+                   Assert.Equal({"Corporate Hangar Array Online", "Silo Offline"}, Ui.Rows(loaded))
                    loaded = CType(pages(1), XtraPOSTabPage)
                    Assert.Equal("Jita IV - Moon 4", loaded.POSLocationTextBox.Text)
                    Assert.Equal("Level 2", loaded.SovereigntyComboBox.Text)
-                   Assert.Equal({"Ship Maintenance Array Online", "Ship Maintenance Array Online"}, Rows(loaded))
+                   Assert.Equal({"Ship Maintenance Array Online", "Ship Maintenance Array Online"}, Ui.Rows(loaded))
                End Sub)
     End Sub
 
@@ -51,7 +47,7 @@ Public Class TowerFileTests
                    Ui.AddTower()
                    Dim second As XtraPOSTabPage = Ui.AddTower()
                    second.POSListComboBox.Text = "Gallente Control Tower"
-                   Dim file As String = TempFile(".pos")
+                   Dim file As String = Ui.TempFile(".pos")
                    Ui.AnswerFile(file)
                    If Ui.Settings.DisplaySaveFileInformation Then Ui.Answer(Of MsgBoxForm)(Sub(f) f.CloseMegBoxFormSimpleButton.PerformClick())
                    main.SaveSingleTowerBarButtonItem.PerformClick()
@@ -63,11 +59,4 @@ Public Class TowerFileTests
                End Sub)
     End Sub
 
-    Private Shared Function Rows(ByVal page As XtraPOSTabPage) As String()
-        Dim result As New List(Of String)
-        For Each item As ListViewItem In page.FitmentListView.Items
-            result.Add(item.Text & " " & item.SubItems(3).Text)
-        Next
-        Return result.ToArray()
-    End Function
 End Class

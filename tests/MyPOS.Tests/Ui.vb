@@ -109,6 +109,20 @@ Friend Module Ui
         Return Started()
     End Function
 
+    ''' <summary>A new file name in the temporary folder.</summary>
+    Friend Function TempFile(ByVal extension As String) As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & extension)
+    End Function
+
+    ''' <summary>Each fitted structure of a tower with its status, as the fitting list shows them.</summary>
+    Friend Function Rows(ByVal page As XtraPOSTabPage) As String()
+        Dim result As New List(Of String)
+        For Each item As ListViewItem In page.FitmentListView.Items
+            result.Add(item.Text & " " & item.SubItems(3).Text)
+        Next
+        Return result.ToArray()
+    End Function
+
     ''' <summary>Adds a tower as Add a Tower does, answering its hint while it shows.</summary>
     Friend Function AddTower() As XtraPOSTabPage
         If Settings.DisplayAddTowerInformation Then Answer(Of MsgBoxForm)(Sub(f) f.CloseMegBoxFormSimpleButton.PerformClick())
