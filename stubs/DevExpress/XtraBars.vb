@@ -5,12 +5,10 @@ Namespace DevExpress.XtraBars
 
     Public Class ItemClickEventArgs
         Inherits EventArgs
-        Public Sub New(ByVal item As BarItem, ByVal link As BarItemLink)
+        Public Sub New(ByVal item As BarItem)
             Me.Item = item
-            Me.Link = link
         End Sub
         Public ReadOnly Property Item As BarItem
-        Public ReadOnly Property Link As BarItemLink
     End Class
 
     Public Enum BarButtonStyle
@@ -112,7 +110,7 @@ Namespace DevExpress.XtraBars
         End Property
 
         Public Overridable Sub PerformClick()
-            If mEnabled Then RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me, New BarItemLink(Me)))
+            If mEnabled Then RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
         End Sub
 
         ''' <summary>The links a drop-down of this item shows; Nothing when it has none.</summary>

@@ -57,11 +57,8 @@ Namespace Microsoft.Office.Interop.Excel
         Friend Sub New(ByVal application As Application)
             mApplication = application
         End Sub
-        Public ReadOnly Property Items As New List(Of Workbook)
         Public Function Add() As Workbook
-            Dim book As New Workbook(mApplication)
-            Items.Add(book)
-            Return book
+            Return New Workbook(mApplication)
         End Function
     End Class
 
@@ -77,10 +74,10 @@ Namespace Microsoft.Office.Interop.Excel
         Friend Sub New(ByVal application As Application)
             mApplication = application
         End Sub
-        Public ReadOnly Property Items As New List(Of Worksheet)
+        Private mCount As Integer
         Public Function Add() As Worksheet
-            Dim sheet As New Worksheet(mApplication, "Sheet" & (Items.Count + 1))
-            Items.Add(sheet)
+            mCount += 1
+            Dim sheet As New Worksheet(mApplication, "Sheet" & mCount)
             mApplication.Show(sheet)
             Return sheet
         End Function
