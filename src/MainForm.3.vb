@@ -159,7 +159,7 @@ Partial Public Class MainForm
             .DefaultExt = ".pos"
             .AddExtension = True
             .Filter = "My POS Fitting Files (*.pft)|*.pft|All Files (*.*)|*.*"
-            .FileName = "Fitment For " & POSListXtraTabControl.TabPages.Item(0).Text & ".pft"
+            .FileName = "Fitment For " & POSListXtraTabControl.SelectedTabPage.Text & ".pft"
             .ShowHelp = False
             .Title = "Save Fitting as..."
             .OverwritePrompt = True

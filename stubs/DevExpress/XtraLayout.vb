@@ -264,6 +264,24 @@ Namespace DevExpress.XtraTab
             End Set
         End Property
 
+        ''' <summary>The page that shows after a change of page or a removal paints, as a DevExpress page does when shown.</summary>
+        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
+            MyBase.OnSelectedIndexChanged(e)
+            If SelectedTab IsNot Nothing Then SelectedTab.Invalidate()
+        End Sub
+
+        ''' <summary>Mono moves the selection only after a page is removed, and leaves hidden a page that takes the selected place.</summary>
+        Protected Overrides Sub OnControlRemoved(ByVal e As ControlEventArgs)
+            MyBase.OnControlRemoved(e)
+            If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf ShowSelectedPage))
+        End Sub
+
+        Private Sub ShowSelectedPage()
+            If SelectedTab Is Nothing Then Return
+            SelectedTab.Show()
+            SelectedTab.Invalidate()
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

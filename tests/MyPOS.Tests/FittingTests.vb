@@ -106,4 +106,22 @@ Public Class FittingTests
                    Assert.Equal("Tower 1", Ui.AddTower().Text)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TheTowerOfAClickedOrRemainingTabIsTheDisplayedTower()
+        Ui.Run(Sub()
+                   Dim main As MainForm = Ui.Started()
+                   Ui.AddTower().POSListComboBox.Text = "Amarr Control Tower Small"
+                   Ui.AddTower()
+                   Ui.ClickTab(main.POSListXtraTabControl, 0)
+                   Assert.Equal("687", main.CPULabel.Text)
+                   main.CalculateDisplayedFuelRequirementsButton.PerformClick()
+                   Assert.Equal("1", main.EnrichedUraniumLabel.Text)
+
+                   main.ClearTowerBarButtonItem.PerformClick()
+                   Ui.Pump()
+                   Assert.Equal("2750", main.CPULabel.Text)
+                   Assert.Equal("500000", main.PGLabel.Text)
+               End Sub)
+    End Sub
 End Class

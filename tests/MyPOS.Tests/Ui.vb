@@ -81,6 +81,9 @@ Friend Module Ui
         Answers.Enqueue(Function(f) If(TypeOf f Is T, Sub() reply(CType(f, T)), Nothing))
     End Sub
 
+    ''' <summary>The file name that the last file dialog answered offered before it was typed over.</summary>
+    Friend OfferedFileName As String
+
     ''' <summary>The next file dialog is answered with this path, as typed in its file name box.</summary>
     Friend Sub AnswerFile(ByVal path As String)
         Answers.Enqueue(Function(f)
@@ -88,6 +91,7 @@ Friend Module Ui
                             FindFileControls(f, box, accept)
                             If box Is Nothing OrElse accept Is Nothing Then Return Nothing
                             Return Sub()
+                                       OfferedFileName = box.Text
                                        box.Text = path
                                        accept.PerformClick()
                                    End Sub
@@ -148,6 +152,16 @@ Friend Module Ui
     ''' <summary>Raises a control's DoubleClick as a double click of the mouse does.</summary>
     Friend Sub DoubleClick(ByVal target As Control)
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Clicks a tab of a tab control with the mouse, then lets the page that shows paint.</summary>
+    Friend Sub ClickTab(ByVal tabs As TabControl, ByVal index As Integer)
+        Dim inside As Point = tabs.GetTabRect(index).Location + New Size(5, 5)
+        Dim press As New MouseEventArgs(MouseButtons.Left, 1, inside.X, inside.Y, 0)
+        For Each name As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(tabs, New Object() {press})
+        Next
+        Pump()
     End Sub
 
     ''' <summary>Lets the forms thread handle its waiting messages.</summary>
