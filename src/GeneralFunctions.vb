@@ -41,6 +41,7 @@ Module GeneralFunctions
             ' ShowDialog blocks until the form closes, so BoxChecked holds the user's final
             ' choice.
             DisplayMsgBoxForm = .BoxChecked
+            .Dispose()
         End With
     End Function
 
@@ -54,6 +55,7 @@ Module GeneralFunctions
             .myHeight = FormHeight
             .ShowDialog()
             DisplayDialogBoxForm = .DialogResult
+            .Dispose()
         End With
     End Function
 
@@ -66,16 +68,16 @@ Module GeneralFunctions
             Dim SysDat As New IO.StreamReader(Application.StartupPath & "\SystemData.txt")
             Dim SysDatString As String = SysDat.ReadToEnd
             SysDat.Close()
-            ' IndexOf is 0-based and finds the first place the ID text appears anywhere in the
-            ' file, even inside a longer number, while InStr starts are 1-based. An ID not found
-            ' (-1) or found at index 0 makes InStr throw, so the fallback name stays.
-            Dim SysIDLocation As Integer = SysDatString.IndexOf(SystemID)
+            ' The ID is matched only as a whole entry at the start of a line, the first line
+            ' included. IndexOf is 0-based while InStr starts are 1-based. An ID not found (-1)
+            ' makes InStr throw, so the fallback name stays.
+            Dim SysIDLocation As Integer = (vbLf & SysDatString).IndexOf(vbLf & SystemID & ",")
             ' Example: text "9,Z" LF "123,Alpha" CR LF with ID "123" at index 4. The comma is at
             ' position 8, so Mid starts at 9. LF is at 15, so the length is 15-4-3-3 = 5, giving
             ' "Alpha". The length assumes CR LF line ends. With no LF after the entry the length
             ' is negative and the fallback is kept.
             ReturnSystemName = Trim(Mid(SysDatString, _
-                                                        (InStr(SysIDLocation, SysDatString, ",") + 1), _
+                                                        (InStr(SysIDLocation + 1, SysDatString, ",") + 1), _
                                                         (InStr(SysIDLocation + 1, SysDatString, vbLf) - _
                                                         SysIDLocation - SystemID.Length - 3)))
         Catch ex As Exception
@@ -120,8 +122,9 @@ Module GeneralFunctions
                     Case XmlNodeType.Element
                         If xmlReader.Name = "CatagoryName" Then
                             ' The array is grown one past the count after each name. The spare
-                            ' slot is trimmed after the loop.
-                            FittingCatagories(myCount) = xmlReader.ReadElementString.ToString
+                            ' slot is trimmed after the loop. ReadString stops on the end tag, so
+                            ' the loop's Read still reaches a name that follows it directly.
+                            FittingCatagories(myCount) = xmlReader.ReadString.ToString
                             myCount += 1
                             ReDim Preserve FittingCatagories(myCount)
                         End If

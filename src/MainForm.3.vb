@@ -70,9 +70,10 @@ Partial Public Class MainForm
             textWriter.WriteEndElement()
             textWriter.Flush()
             textWriter.Close()
-            ' The file counts as unmodified only after the write completes. CurrentFile then
-            ' becomes the suggested name for the next save.
-            GeneralFunctions.FileModified = False
+            ' The file counts as unmodified only after the write completes, and only when the
+            ' displayed tower is the only one. CurrentFile then becomes the suggested name for the
+            ' next save.
+            GeneralFunctions.FileModified = POSListXtraTabControl.TabPages.Count > 1
             CurrentFile = .FileName
             UpdateCaption()
             If My.Settings.DisplaySaveFileInformation = True Then
@@ -156,7 +157,7 @@ Partial Public Class MainForm
 
         With sfdSaveTowerFittings
 
-            .DefaultExt = ".pos"
+            .DefaultExt = ".pft"
             .AddExtension = True
             .Filter = "My POS Fitting Files (*.pft)|*.pft|All Files (*.*)|*.*"
             .FileName = "Fitment For " & POSListXtraTabControl.SelectedTabPage.Text & ".pft"

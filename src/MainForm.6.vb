@@ -27,17 +27,16 @@ Partial Public Class MainForm
         '==== Save price settings
         My.Settings.SavePrices = SavePriceChangesBarCheckItem.Checked
         If SavePriceChangesBarCheckItem.Checked = True Then
-            ' Each price box must hold text CInt can convert. Empty or non-numeric text throws
-            ' here while the form is closing.
-            My.Settings.EUPrice = CInt(EUPriceTextBox.Text)
-            My.Settings.OPrice = CInt(OPriceTextBox.Text)
-            My.Settings.MPPrice = CInt(MPPriceTextBox.Text)
-            My.Settings.CPrice = CInt(CPriceTextBox.Text)
-            My.Settings.RPrice = CInt(RPriceTextBox.Text)
-            My.Settings.IPrice = CInt(IPriceTextBox.Text)
-            My.Settings.LOPrice = CInt(LOPriceTextBox.Text)
-            My.Settings.HWPrice = CInt(HWPriceTextBox.Text)
-            My.Settings.CHPrice = CInt(CHPriceTextBox.Text)
+            ' Val reads an empty or non-numeric price box as 0, as the cost calculation does.
+            My.Settings.EUPrice = CInt(Val(EUPriceTextBox.Text))
+            My.Settings.OPrice = CInt(Val(OPriceTextBox.Text))
+            My.Settings.MPPrice = CInt(Val(MPPriceTextBox.Text))
+            My.Settings.CPrice = CInt(Val(CPriceTextBox.Text))
+            My.Settings.RPrice = CInt(Val(RPriceTextBox.Text))
+            My.Settings.IPrice = CInt(Val(IPriceTextBox.Text))
+            My.Settings.LOPrice = CInt(Val(LOPriceTextBox.Text))
+            My.Settings.HWPrice = CInt(Val(HWPriceTextBox.Text))
+            My.Settings.CHPrice = CInt(Val(CHPriceTextBox.Text))
         End If
 
         '==== Ignore Charters
@@ -471,7 +470,7 @@ Partial Public Class MainForm
             POSListXtraTabControl.Enabled = False
 
             'Change File Modified Variable on Main Form
-            If (CurrentFile <> "Untitled") Or (CurrentFile <> "") Then FileModified = True
+            FileModified = (CurrentFile <> "Untitled") And (CurrentFile <> "")
         ElseIf POSListXtraTabControl.TabPages.Count = 1 Then
             FileModified = True
             ClearTowersMainMenuBarButtonItem.Enabled = True
@@ -641,8 +640,9 @@ Partial Public Class MainForm
             FormatNumber(SpaceTakenOne, 1) & " m3 of " & _
             FormatNumber(TowerM3ForFuelReqsProgressBarControl.Properties.Maximum, 1) & " m3 used."
 
-            'Set Forecolor of progress bar to default (black)
+            'Set Forecolor of progress bar to default (black) and its back color to its default
             TowerM3ForFuelReqsProgressBarControl.ForeColor = Black
+            TowerM3ForFuelReqsProgressBarControl.ResetBackColor()
         End If
 
         'Set progress bar value to position calculated above

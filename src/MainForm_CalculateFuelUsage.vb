@@ -53,12 +53,13 @@ Partial Public Class MainForm
 
             Dim fuellist() As StarbaseDetail.FuelListItem = StarbaseDetail.FuelList
 
+            ' The boxes are emptied first, so a fuel missing from the list leaves its box empty.
+            ClearFuelSupplyCalcs()
             ' An empty fuel list has a UBound of -1, so the loop body never runs.
             For k As Integer = 0 To UBound(fuellist)
                 ' Several type IDs share one box. All four isotope types write IsotopesTextBox and
                 ' all four charter types write ChartersTextBox, so when more than one is present
-                ' the last one in the list wins. Boxes for fuels missing from the list keep their
-                ' previous text.
+                ' the last one in the list wins.
                 Select Case fuellist(k).TypeId
                     Case 44
                         EnrichedUraniumTextBox.Text = CStr(fuellist(k).Quantity)
@@ -220,10 +221,10 @@ Partial Public Class MainForm
         xlSheet = xlBook.Sheets.Add
         With xlSheet
             ' Excel rejects sheet names that are empty, longer than 31 characters, contain
-            ' characters such as : \ / ? * [ ], or match another sheet in the workbook. Such tower
-            ' names make this assignment throw.
-            .Name = Me.TowerNameHolderTextEdit.Text
-            .Cells(row, 1) = "Blah"
+            ' characters such as : \ / ? * [ ], or match another sheet in the workbook. Those
+            ' characters are dropped and the name is cut to 31 characters.
+            .Name = Strings.Left(System.Text.RegularExpressions.Regex.Replace(Me.TowerNameHolderTextEdit.Text, "[:\\/?*\[\]]", ""), 31)
+            .Cells(row, 1) = ""
         End With
         If Me.LocationHolderTextBox.Text = "" Then
             Location = " at a location not specified."

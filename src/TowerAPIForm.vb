@@ -39,11 +39,13 @@ Public Class TowerAPIForm
 
         If mCharacterList.CharacterListItems.Length > 0 Then
             ReDim myCharacters(mCharacterList.CharacterListItems.Length)
+            CharactersComboBox.Properties.Items.Clear()
             For index As Integer = 0 To mCharacterList.CharacterListItems.Length - 1
 
                 myCharacters(index).CharacterName = mCharacterList.CharacterListItems(index).Name
                 myCharacters(index).CharacterID = mCharacterList.CharacterListItems(index).CharacterId
                 myCharacters(index).CorpName = mCharacterList.CharacterListItems(index).CorporationName
+                myCharacters(index).CorpID = mCharacterList.CharacterListItems(index).CorporationId
 
                 CharactersComboBox.Properties.Items.Add(myCharacters(index).CharacterName)
             Next
@@ -175,8 +177,8 @@ Public Class TowerAPIForm
         'Remember this for next time
         My.Settings.ProxyConfig = CInt(Val(ProxySettingsRadioGroup.EditValue))
         My.Settings.HTTPProxyName = HTTPProxyTextBox.Text
-        ' A non-numeric or empty port makes CInt throw here, before Save is reached.
-        My.Settings.HTTPProxyPort = CInt(HTTPPortTextBox.Text)
+        ' A non-numeric or empty port is stored as 0.
+        My.Settings.HTTPProxyPort = CInt(Val(HTTPPortTextBox.Text))
         My.Settings.HTTPProxyUser = DomainandUserTextBox.Text
         My.Settings.HTTPProxyPassword = PasswordTextBox.Text
         My.Settings.MasterAPIKey = APIKeyTextBox.Text
@@ -269,7 +271,7 @@ Public Class TowerAPIForm
                     If String.IsNullOrEmpty(HTTPProxyTextBox.Text) Then
                         libeveapi.EveApi.UnsetProxy()
                     Else
-                        If String.IsNullOrEmpty(My.Settings.HTTPProxyUser) Then
+                        If String.IsNullOrEmpty(DomainandUserTextBox.Text) Then
                             libeveapi.EveApi.SetProxy(HTTPProxyTextBox.Text, CInt(HTTPPortTextBox.Text))
                         Else
                             libeveapi.EveApi.SetProxy(HTTPProxyTextBox.Text, CInt(HTTPPortTextBox.Text), DomainandUserTextBox.Text, PasswordTextBox.Text)
@@ -318,13 +320,13 @@ Public Class TowerAPIForm
             fileReader = New IO.StreamReader(Application.StartupPath & "\" & "MoonData.txt")
             tmpStr = fileReader.ReadToEnd
             fileReader.Close()
-            startPlace = tmpStr.IndexOf(MoonID)
+            startPlace = (vbLf & tmpStr).IndexOf(vbLf & MoonID & ",")
 
-            ' The ID is matched as plain text and its first occurrence anywhere in the file is
-            ' used. The name runs from the next comma to the end of that line. If the ID is
-            ' absent, IndexOf gives -1, InStr rejects that start and the catch below returns an
+            ' The ID is matched only as a whole entry at the start of a line, the first line
+            ' included. The name runs from the next comma to the end of that line. If the ID is
+            ' absent, IndexOf gives -1, InStr rejects the start 0 and the catch below returns an
             ' empty string.
-            tmpStr2 = Trim(Mid(tmpStr, InStr(startPlace, tmpStr, ",") + 1, InStr(startPlace + 1, tmpStr, vbLf) - startPlace - MoonID.Length - 3))
+            tmpStr2 = Trim(Mid(tmpStr, InStr(startPlace + 1, tmpStr, ",") + 1, InStr(startPlace + 1, tmpStr, vbLf) - startPlace - MoonID.Length - 3))
 
             Return tmpStr2
 

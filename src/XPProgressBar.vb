@@ -22,6 +22,7 @@ Public Class XPProgressBar
     ''' The outline and fill depend on the size, so a resize forces a full repaint.
     ''' </summary>
     Protected Overrides Sub OnResize(ByVal e As EventArgs)
+        MyBase.OnResize(e)
         Me.Invalidate()
     End Sub
 
@@ -134,16 +135,18 @@ Public Class XPProgressBar
         Dim fillArea As New Region(path)
         e.Graphics.FillRegion(Brushes.White, fillArea)
         brush.Dispose()
+        fillArea.Dispose()
+        path.Dispose()
 
         ' Skips the fill when the range is empty, which also avoids dividing by zero below.
-        If _Maximum = _Minimum OrElse _Value = 0 Then
+        If _Maximum = _Minimum OrElse _Value = _Minimum Then
             drawBorder(e.Graphics)
             Return
         End If
 
-        ' The fill width is the control width scaled by Value over the range. With Width 331,
-        ' range 0 to 100 and Value 50, 165.5 is rounded by CLng to 166.
-        Dim barWidth As Long = CLng(Me.Width * _Value / (_Maximum - _Minimum))
+        ' The fill width is the control width scaled by Value's share of the range. With Width
+        ' 331, range 0 to 100 and Value 50, 165.5 is rounded by CLng to 166.
+        Dim barWidth As Long = CLng(Me.Width * (_Value - _Minimum) / (_Maximum - _Minimum))
 
         If barWidth = 0 Then
             drawBorder(e.Graphics)
@@ -180,9 +183,11 @@ Public Class XPProgressBar
                 Dim i As Integer
                 ' The loop includes steps, so one more line is drawn than there are segments; for
                 ' 168 that is 22 lines at x = 3, 11, ..., 171.
-                For i = 0 To steps
-                    e.Graphics.DrawLine(New Pen(penColor, 2), (step__1 * i) + 3, 0, (step__1 * i) + 3, Me.Height)
-                Next i
+                Using linePen As New Pen(penColor, 2)
+                    For i = 0 To steps
+                        e.Graphics.DrawLine(linePen, (step__1 * i) + 3, 0, (step__1 * i) + 3, Me.Height)
+                    Next i
+                End Using
         End Select
 
         Me.drawBorder(e.Graphics)
@@ -199,9 +204,9 @@ Public Class XPProgressBar
         Dim p2 As Point() = New Point(5) {New Point(2, 2), New Point(3, 1), New Point(4, 1), New Point(w - 5, 1), New Point(w - 4, 1), New Point(w - 3, 2)}
 
         ' Tension 0 draws straight segments; repeating the first point closes the outline.
-        g.DrawCurve(New Pen(Brushes.Gray, 1), p1, 0)
-        g.DrawCurve(New Pen(Brushes.LightGray, 1), p2, 0)
-        g.DrawLine(New Pen(Brushes.LightGray, 1), 2, 2, 2, h - 3)
+        g.DrawCurve(Pens.Gray, p1, 0)
+        g.DrawCurve(Pens.LightGray, p2, 0)
+        g.DrawLine(Pens.LightGray, 2, 2, 2, h - 3)
 
     End Sub
 

@@ -381,6 +381,8 @@ Public Class XtraPOSTabPage
     Private Sub RemoveItemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveItemToolStripMenuItem.Click
         If FitmentListView.SelectedItems.Count > 0 Then
             FitmentListView.Items.Remove(FitmentListView.SelectedItems(0))
+            GeneralFunctions.FileModified = True
+            MainForm.UpdateCaption()
         End If
         MainForm.CalculatePGandCPU(Me.FitmentListView)
     End Sub
@@ -446,7 +448,7 @@ Public Class XtraPOSTabPage
             .StringToDisplay = "Enter a new tower name:"
             .ShowDialog()
             Me.Text = .StringToReturn
-
+            .Dispose()
         End With
         MainForm.TowerNameHolderTextEdit.Text = Me.Text
     End Sub

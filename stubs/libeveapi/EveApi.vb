@@ -13,7 +13,8 @@ Namespace libeveapi
                 items.Add(New CharacterList.CharacterListItem With {
                     .Name = row.GetAttribute("name"),
                     .CharacterId = CInt(row.GetAttribute("characterID")),
-                    .CorporationName = row.GetAttribute("corporationName")})
+                    .CorporationName = row.GetAttribute("corporationName"),
+                    .CorporationId = CInt(row.GetAttribute("corporationID"))})
             Next
             list.CharacterListItems = items.ToArray()
             Return list
@@ -98,6 +99,7 @@ Namespace libeveapi
             Public Property Name As String
             Public Property CharacterId As Integer
             Public Property CorporationName As String
+            Public Property CorporationId As Integer
         End Class
     End Class
 

@@ -75,6 +75,8 @@ Public Class ApiTests
                    Assert.Equal("Amarr VIII (Oris) - Moon 1", page.POSLocationTextBox.Text)
                    Assert.Equal("1000001", Ui.Settings.MasterUserID)
                    Assert.Equal("90000001", Ui.Settings.MasterCharacterID)
+                   Assert.Equal("Amarr", GeneralFunctions.ReturnSystemName("30002187"))
+                   Assert.Equal("System ID 2187", GeneralFunctions.ReturnSystemName("2187"))
                End Sub)
     End Sub
 
@@ -125,11 +127,12 @@ Public Class ApiTests
                                                                            End Sub)
                                                   f.ProxySettingsRadioGroup.EditValue = 1
                                                   f.ProxySettingsRadioGroup.EditValue = 0
-                                                  f.HTTPPortTextBox.Text = "3128"
+                                                  f.HTTPPortTextBox.Text = ""
                                                   f.Close()
                                               End Sub)
                    Assert.Equal("Proxy Setup Error", title)
                    Assert.Equal(0, Ui.Settings.ProxyConfig)
+                   Assert.Equal(0, Ui.Settings.HTTPProxyPort)
                End Sub)
     End Sub
 
@@ -140,7 +143,14 @@ Public Class ApiTests
                    AddApiTowers(main, Sub(f)
                                       End Sub)
                    main.FuelRequirementsTabControl.SelectedTabPage = main.FuelSupplyXtraTabPage
+                   Ui.ClickTab(main.POSListXtraTabControl, 0)
                    Assert.True(main.DownloadFuelSimpleButton.Enabled)
+                   Ui.Answer(Of DialogForm)(Sub(f) f.OKSimpleButton.PerformClick())
+                   If Ui.Settings.DisplayAfterDownloadMessage Then Ui.Answer(Of MsgBoxForm)(Sub(f) f.CloseMegBoxFormSimpleButton.PerformClick())
+                   main.DownloadFuelSimpleButton.PerformClick()
+                   Assert.Equal("30000", main.HeavyWaterTextBox.Text)
+
+                   Ui.ClickTab(main.POSListXtraTabControl, 1)
                    Ui.Answer(Of DialogForm)(Sub(f) f.OKSimpleButton.PerformClick())
                    If Ui.Settings.DisplayAfterDownloadMessage Then Ui.Answer(Of MsgBoxForm)(Sub(f) f.CloseMegBoxFormSimpleButton.PerformClick())
                    main.DownloadFuelSimpleButton.PerformClick()

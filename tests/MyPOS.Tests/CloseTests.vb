@@ -5,10 +5,12 @@ Public Class CloseTests
                    Dim main As MainForm = Ui.Started()
                    Ui.AddTower()
                    main.EUPriceTextBox.Text = "450"
+                   main.OPriceTextBox.Text = ""
                    Ui.Answer(Of DialogForm)(Sub(f) f.CancelSimpleButton.PerformClick())
                    main.Close()
                    Assert.True(main.Visible)
                    Assert.Equal(450, Ui.Settings.EUPrice)
+                   Assert.Equal(0, Ui.Settings.OPrice)
 
                    Dim file As String = Ui.TempFile(".pos")
                    Ui.Answer(Of DialogForm)(Sub(f) f.YesSimpleButton.PerformClick())

@@ -72,8 +72,10 @@ Public Class FittingTests
                    page.FitmentListView.Items(10).Selected = True
                    Ui.DoubleClick(page.FitmentListView)
                    page.FitmentListView.Items(0).Selected = True
+                   GeneralFunctions.FileModified = False
                    page.RemoveItemToolStripMenuItem.PerformClick()
                    Assert.Equal(9, page.FitmentListView.Items.Count)
+                   Assert.True(GeneralFunctions.FileModified)
                    Assert.Equal("9750  /", main.CPUUsedLabel.Text)
 
                    ColumnClick(page, 1)

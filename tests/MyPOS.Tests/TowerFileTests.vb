@@ -51,6 +51,7 @@ Public Class TowerFileTests
                    Ui.AnswerFile(file)
                    If Ui.Settings.DisplaySaveFileInformation Then Ui.Answer(Of MsgBoxForm)(Sub(f) f.CloseMegBoxFormSimpleButton.PerformClick())
                    main.SaveSingleTowerBarButtonItem.PerformClick()
+                   Assert.EndsWith("*", main.Text)
                    Dim saved As New Xml.XmlDocument
                    saved.Load(file)
                    Assert.Equal(1, saved.SelectNodes("/Towers/Tower").Count)
