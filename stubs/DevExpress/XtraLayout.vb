@@ -240,6 +240,11 @@ Namespace DevExpress.XtraTab
                 OnPaint(New PaintEventArgs(g, ClientRectangle))
             End Using
         End Sub
+
+        ''' <summary>A page taken out of its tab control paints no more.</summary>
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            If Parent IsNot Nothing Then MyBase.OnPaint(e)
+        End Sub
     End Class
 
     Public Class XtraTabControl
