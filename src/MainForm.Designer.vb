@@ -784,9 +784,9 @@ Partial Class MainForm
         Me.FuelRequirementsTabControl.Location = New System.Drawing.Point(3, 271)
         Me.FuelRequirementsTabControl.Name = "FuelRequirementsTabControl"
         Me.FuelRequirementsTabControl.SelectedTabPage = Me.FuelRequirementsXtraTabPage
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeFuelRequirementsTab()
+        InitializeFuelSupplyAndCostsTabs()
+        InitializeLayoutAndTowerHolders()
     End Sub
 
 End Class
