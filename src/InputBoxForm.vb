@@ -43,7 +43,7 @@ Public Class InputBoxForm
     ''' Runs on every way the form closes (button, Enter via AcceptButton, title-bar X, Alt+F4), so
     ''' the caller always gets OK and the typed text, never Cancel.
     ''' </summary>
-    Private Sub MsgBoxForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub InputBoxForm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.StringToReturn = TowerNameTextEdit.Text
     End Sub
@@ -52,7 +52,7 @@ Public Class InputBoxForm
     ''' The prompt and title are copied only here, so set them before showing the form; later
     ''' changes are not displayed.
     ''' </summary>
-    Private Sub MsgBoxForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub InputBoxForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DisplayLabelControl.Text = StringToDisplay
         Me.Text = DialogTitle
     End Sub

@@ -109,7 +109,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub IgnoreChartersBarButtonItem_ItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles IgnoreChartersBarCheckItem.ItemClick
+    Private Sub IgnoreChartersBarCheckItem_ItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles IgnoreChartersBarCheckItem.ItemClick
         ' The check state is stored before the charter fields are updated.
         My.Settings.IgnoreCharters = Me.IgnoreChartersBarCheckItem.Checked
         EnableCharterFields()

@@ -202,7 +202,7 @@ Partial Public Class MainForm
             If TowerName = "" Then TowerName = "Tower " & TowerCount
             .Text = TowerName
             .SetupTowerStats(TowerType, myLocation, SOV, myStructures, myStructureStatus, myTowerID)
-            .POSTabPage_Enter(Me, New System.EventArgs)
+            .POSTabPage_Paint(Me, New System.EventArgs)
 
             'Add the new xtraPOSTab global tab control
             POSListXtraTabControl.TabPages.Add(tmpTabPage)

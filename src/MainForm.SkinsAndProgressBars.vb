@@ -107,7 +107,7 @@ Partial Public Class MainForm
         ClearTextBoxBackgrounds()
     End Sub
 
-    Private Sub MechnicalPartsTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MechanicalPartsTextBox.TextChanged
+    Private Sub MechanicalPartsTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MechanicalPartsTextBox.TextChanged
         ClearTextBoxBackgrounds()
     End Sub
 

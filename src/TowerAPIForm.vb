@@ -76,7 +76,7 @@ Public Class TowerAPIForm
 
     End Sub
 
-    Private Sub GetTowerDataSimpleButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FindTowerDataSimpleButton.Click
+    Private Sub FindTowerDataSimpleButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FindTowerDataSimpleButton.Click
         Dim hadError As Boolean = False
         'This variable is used later
         EmptySpaceItemForTowerInfo.Text = "Status: Retrieving towers..."

@@ -253,10 +253,10 @@ Public Class XtraPOSTabPage
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles Paint. It runs on every repaint and copies this page's tower,
-    ''' location, sovereignty and totals into the main form's holders.
+    ''' Runs on every repaint and copies this page's tower, location, sovereignty and totals into
+    ''' the main form's holders.
     ''' </summary>
-    Friend Sub POSTabPage_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Paint
+    Friend Sub POSTabPage_Paint(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Paint
         MainForm.TowerIDHolderTextBox.Text = TowerIDTextEdit.Text
         ' The default tower ID "0" has length 1 and counts as a manually planned tower. A longer
         ' ID locks the tower type and relabels it "Tower (API):".
@@ -423,7 +423,7 @@ Public Class XtraPOSTabPage
         GetTowerPG(GetTowerItemID(POSListComboBox.Text))
         ' Calls the Paint handler directly so the main form picks up the new tower's CPU and PG
         ' limits at once.
-        POSTabPage_Enter(Me, New System.EventArgs)
+        POSTabPage_Paint(Me, New System.EventArgs)
         MainForm.CalculatePGandCPU(Me.FitmentListView)
     End Sub
 
