@@ -353,7 +353,7 @@ Partial Public Class MainForm
 
     Private Sub LoadPOSDataBarButtonItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles LoadPOSDataBarButtonItem.ItemClick
         Dim LoginForEVE As New TowerAPIForm
-        Dim TowersFromAPI() As String, SystemName As String, InputString As String, TowerState As String
+        Dim TowersFromAPI() As String, TowerLocation As String, TowerType As String, TowerID As String
 
         LoginForEVE.ShowDialog()
 
@@ -361,20 +361,20 @@ Partial Public Class MainForm
             ' The loop below stops at UBound - 1, so the piece after the last "|" is skipped; it
             ' is empty when the data ends with "|".
             TowersFromAPI = Split(LoginForEVE.TowerData, "|")
-            'Break up the loaded towers into tower names, tower state, and system
+            'Break up the loaded towers into tower types, tower IDs, and locations
 
             For i As Integer = 0 To UBound(TowersFromAPI) - 1
                 ' The name is the text before the first "-" minus the one character ahead of it.
                 ' In "Tower A - ..." the "-" is at 9, giving 7 characters, "Tower A". Data without
                 ' "-" makes the length negative and Mid throws.
-                InputString = Mid(TowersFromAPI(i), 1, InStr(TowersFromAPI(i), "-") - 2)
+                TowerType = Mid(TowersFromAPI(i), 1, InStr(TowersFromAPI(i), "-") - 2)
                 ' Takes the text after "Unique ID: " (11 characters) and stops three characters
                 ' short of "Moon ID: ", dropping those three characters.
-                TowerState = Mid(TowersFromAPI(i), InStr(TowersFromAPI(i), "Unique ID: ") + 11, InStr(TowersFromAPI(i), "Moon ID: ") - InStr(TowersFromAPI(i), "Unique ID: ") - 14)
+                TowerID = Mid(TowersFromAPI(i), InStr(TowersFromAPI(i), "Unique ID: ") + 11, InStr(TowersFromAPI(i), "Moon ID: ") - InStr(TowersFromAPI(i), "Unique ID: ") - 14)
                 ' Takes everything after "Moon ID: " to the end of the entry.
-                SystemName = Mid(TowersFromAPI(i), InStr(TowersFromAPI(i), "Moon ID: ") + 9, Len(TowersFromAPI(i)) - (InStr(TowersFromAPI(i), "Moon ID: ") + 8))
+                TowerLocation = Mid(TowersFromAPI(i), InStr(TowersFromAPI(i), "Moon ID: ") + 9, Len(TowersFromAPI(i)) - (InStr(TowersFromAPI(i), "Moon ID: ") + 8))
 
-                AddTowers(InputString, SystemName, "None", "", "", TowerState, "")
+                AddTowers(TowerType, TowerLocation, "None", "", "", TowerID, "")
             Next
 
         End If
@@ -384,7 +384,7 @@ Partial Public Class MainForm
 
     Private Sub FillFuelReqsSimpleButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FillFuelReqsSimpleButton.Click
         'This will simplify the filling of the fuel requirements 
-        Dim FuelUsage(8) As Long, TimeIntervalInDays As Long
+        Dim FuelUsage(8) As Long, TimeIntervalInHours As Long
 
         'Not connected to the API like others. Turn it off.
         CalculateAll = False
@@ -420,21 +420,21 @@ Partial Public Class MainForm
             ' The quotient is the hours of fuel the cargo bay holds, as the division by 24 below
             ' shows. For example, 27500 / 55 m3 per hour gives 500, and each hourly usage is then
             ' multiplied by 500.
-            TimeIntervalInDays = Math.Floor(27500 / SpaceNeededInm3PerHour(FuelUsage))
+            TimeIntervalInHours = Math.Floor(27500 / SpaceNeededInm3PerHour(FuelUsage))
         ElseIf InStr(POSTypeHolderTextBox.Text, "Medium") > 0 Then
-            TimeIntervalInDays = Math.Floor(55000 / SpaceNeededInm3PerHour(FuelUsage))
+            TimeIntervalInHours = Math.Floor(55000 / SpaceNeededInm3PerHour(FuelUsage))
         Else
-            TimeIntervalInDays = Math.Floor(110000 / SpaceNeededInm3PerHour(FuelUsage))
+            TimeIntervalInHours = Math.Floor(110000 / SpaceNeededInm3PerHour(FuelUsage))
         End If
 
         For i As Integer = 0 To 8
-            FuelUsage(i) *= TimeIntervalInDays
+            FuelUsage(i) *= TimeIntervalInHours
         Next
 
         IntervalComboBox.Text = "Days"
         ' Rounding down means 500 hours shows as 20 days, while the amounts above cover the full
         ' 500 hours (about 20.8 days).
-        TimeIntervalNumericUpDown.EditValue = Math.Floor(TimeIntervalInDays / 24) 'This is intentional to round the number down.
+        TimeIntervalNumericUpDown.EditValue = Math.Floor(TimeIntervalInHours / 24) 'This is intentional to round the number down.
 
         'Place these values in the spots in the label controls and the progress bar.
         EnrichedUraniumLabel.Text = FuelUsage(0).ToString

@@ -311,24 +311,21 @@ Public Class TowerAPIForm
         Try
 
             Dim fileReader As IO.StreamReader
-            Dim tmpStr As String
-            Dim tmpStr2 As String
+            Dim MoonDataString As String
             Dim startPlace As Integer
 
             ' MoonData.txt is read from the application folder in full on every call, so it is
             ' read once per tower in the list.
             fileReader = New IO.StreamReader(Application.StartupPath & "\" & "MoonData.txt")
-            tmpStr = fileReader.ReadToEnd
+            MoonDataString = fileReader.ReadToEnd
             fileReader.Close()
-            startPlace = (vbLf & tmpStr).IndexOf(vbLf & MoonID & ",")
+            startPlace = (vbLf & MoonDataString).IndexOf(vbLf & MoonID & ",")
 
             ' The ID is matched only as a whole entry at the start of a line, the first line
             ' included. The name runs from the next comma to the end of that line. If the ID is
             ' absent, IndexOf gives -1, InStr rejects the start 0 and the catch below returns an
             ' empty string.
-            tmpStr2 = Trim(Mid(tmpStr, InStr(startPlace + 1, tmpStr, ",") + 1, InStr(startPlace + 1, tmpStr, vbLf) - startPlace - MoonID.Length - 3))
-
-            Return tmpStr2
+            Return Trim(Mid(MoonDataString, InStr(startPlace + 1, MoonDataString, ",") + 1, InStr(startPlace + 1, MoonDataString, vbLf) - startPlace - MoonID.Length - 3))
 
         Catch ex As Exception
             ' An empty result makes the caller fall back to the system name.

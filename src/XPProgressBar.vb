@@ -175,8 +175,8 @@ Public Class XPProgressBar
         e.Graphics.FillRectangle(gradient, rect)
         gradient.Dispose()
 
-        Dim step__1 As Integer = 8
-        Dim steps As Integer = CInt(barWidth / step__1)
+        Dim stepWidth As Integer = 8
+        Dim steps As Integer = CInt(barWidth / stepWidth)
         Dim penColor As Color = Color.White
         Select Case _FillStyle
             Case FillStyles.Dashed
@@ -185,7 +185,7 @@ Public Class XPProgressBar
                 ' 168 that is 22 lines at x = 3, 11, ..., 171.
                 Using linePen As New Pen(penColor, 2)
                     For i = 0 To steps
-                        e.Graphics.DrawLine(linePen, (step__1 * i) + 3, 0, (step__1 * i) + 3, Me.Height)
+                        e.Graphics.DrawLine(linePen, (stepWidth * i) + 3, 0, (stepWidth * i) + 3, Me.Height)
                     Next i
                 End Using
         End Select
