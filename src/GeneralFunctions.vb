@@ -124,7 +124,7 @@ Module GeneralFunctions
                             ' The array is grown one past the count after each name. The spare
                             ' slot is trimmed after the loop. ReadString stops on the end tag, so
                             ' the loop's Read still reaches a name that follows it directly.
-                            FittingCatagories(myCount) = xmlReader.ReadString.ToString
+                            FittingCatagories(myCount) = xmlReader.ReadString
                             myCount += 1
                             ReDim Preserve FittingCatagories(myCount)
                         End If
@@ -157,12 +157,12 @@ Module GeneralFunctions
                         ' leaves the reader on the following node, so an adjacent next element is
                         ' read by the next If. PG closes a record, so each fitting must list PG
                         ' last, and every field before it fills the current slot.
-                        If xmlReader.Name = "CatagoryName" Then myFittings(myCount).CatagoryName = xmlReader.ReadElementString.ToString
-                        If xmlReader.Name = "ItemID" Then myFittings(myCount).ItemID = CInt(xmlReader.ReadElementString.ToString)
-                        If xmlReader.Name = "ItemName" Then myFittings(myCount).ItemName = xmlReader.ReadElementString.ToString
-                        If xmlReader.Name = "CPU" Then myFittings(myCount).CPU = CInt(xmlReader.ReadElementString.ToString)
+                        If xmlReader.Name = "CatagoryName" Then myFittings(myCount).CatagoryName = xmlReader.ReadElementString
+                        If xmlReader.Name = "ItemID" Then myFittings(myCount).ItemID = CInt(xmlReader.ReadElementString)
+                        If xmlReader.Name = "ItemName" Then myFittings(myCount).ItemName = xmlReader.ReadElementString
+                        If xmlReader.Name = "CPU" Then myFittings(myCount).CPU = CInt(xmlReader.ReadElementString)
                         If xmlReader.Name = "PG" Then
-                            myFittings(myCount).PG = CInt(xmlReader.ReadElementString.ToString)
+                            myFittings(myCount).PG = CInt(xmlReader.ReadElementString)
                             myCount += 1
                             ReDim Preserve myFittings(myCount)
                         End If
@@ -212,22 +212,22 @@ Module GeneralFunctions
 
                 Select Case xmlReader.NodeType
                     Case XmlNodeType.Element
-                        If xmlReader.Name = "ItemID" Then myTowers(myCount).ItemID = CInt(xmlReader.ReadElementString.ToString)
-                        If xmlReader.Name = "ItemName" Then myTowers(myCount).ItemName = xmlReader.ReadElementString.ToString
-                        If xmlReader.Name = "CPU" Then myTowers(myCount).CPU = CInt(xmlReader.ReadElementString.ToString)
-                        If xmlReader.Name = "PG" Then myTowers(myCount).PG = CInt(xmlReader.ReadElementString.ToString)
-                        If xmlReader.Name = "EnrichedUranium" Then myTowers(myCount).EnrichedUraniumReq = CInt(xmlReader.ReadElementString.ToString)
-                        If xmlReader.Name = "Oxygen" Then myTowers(myCount).OxygenReq = CInt(xmlReader.ReadElementString.ToString)
-                        If xmlReader.Name = "MechanicalParts" Then myTowers(myCount).MechanicalPartsReq = CInt(xmlReader.ReadElementString.ToString)
-                        If xmlReader.Name = "Coolant" Then myTowers(myCount).CoolantReq = CInt(xmlReader.ReadElementString.ToString)
-                        If xmlReader.Name = "Robotics" Then myTowers(myCount).RoboticsReq = CInt(xmlReader.ReadElementString.ToString)
-                        If xmlReader.Name = "Isotopes" Then myTowers(myCount).IsotopesReq = CInt(xmlReader.ReadElementString.ToString)
-                        If xmlReader.Name = "LiquidOzone" Then myTowers(myCount).LiquidOzoneReq = CInt(xmlReader.ReadElementString.ToString)
-                        If xmlReader.Name = "HeavyWater" Then myTowers(myCount).HeavyWaterReq = CInt(xmlReader.ReadElementString.ToString)
+                        If xmlReader.Name = "ItemID" Then myTowers(myCount).ItemID = CInt(xmlReader.ReadElementString)
+                        If xmlReader.Name = "ItemName" Then myTowers(myCount).ItemName = xmlReader.ReadElementString
+                        If xmlReader.Name = "CPU" Then myTowers(myCount).CPU = CInt(xmlReader.ReadElementString)
+                        If xmlReader.Name = "PG" Then myTowers(myCount).PG = CInt(xmlReader.ReadElementString)
+                        If xmlReader.Name = "EnrichedUranium" Then myTowers(myCount).EnrichedUraniumReq = CInt(xmlReader.ReadElementString)
+                        If xmlReader.Name = "Oxygen" Then myTowers(myCount).OxygenReq = CInt(xmlReader.ReadElementString)
+                        If xmlReader.Name = "MechanicalParts" Then myTowers(myCount).MechanicalPartsReq = CInt(xmlReader.ReadElementString)
+                        If xmlReader.Name = "Coolant" Then myTowers(myCount).CoolantReq = CInt(xmlReader.ReadElementString)
+                        If xmlReader.Name = "Robotics" Then myTowers(myCount).RoboticsReq = CInt(xmlReader.ReadElementString)
+                        If xmlReader.Name = "Isotopes" Then myTowers(myCount).IsotopesReq = CInt(xmlReader.ReadElementString)
+                        If xmlReader.Name = "LiquidOzone" Then myTowers(myCount).LiquidOzoneReq = CInt(xmlReader.ReadElementString)
+                        If xmlReader.Name = "HeavyWater" Then myTowers(myCount).HeavyWaterReq = CInt(xmlReader.ReadElementString)
                         ' Charters closes a tower record, so it must be the last element of each
                         ' tower.
                         If xmlReader.Name = "Charters" Then
-                            myTowers(myCount).ChartersReq = CInt(xmlReader.ReadElementString.ToString)
+                            myTowers(myCount).ChartersReq = CInt(xmlReader.ReadElementString)
                             myCount += 1
                             ReDim Preserve myTowers(myCount)
                         End If

@@ -104,7 +104,7 @@ Partial Public Class MainForm
             ' turns the setting off for later downloads.
             If My.Settings.DisplayAfterDownloadMessage = True Then My.Settings.DisplayAfterDownloadMessage = Not GeneralFunctions.DisplayMsgBoxForm("You have downloaded your towers fuel supply and it has been entered on this screen.  Click the Copy button to create a low fuel evemail compatible copy then go to the Fuel Requirements page to compare your requirements to what you just downloaded.", "Fuel Downloaded")
         Catch excep As Exception
-            GeneralFunctions.DisplayDialogBoxForm("Error getting tower details for tower ID " & TowerIDHolderTextBox.Text & ".  Make sure the API you are using is in the same corp as this tower or try downloading the tower information again.  Details of this error: " & Chr(13) & Chr(10) & excep.Message, "API Error", False, 225, False)
+            GeneralFunctions.DisplayDialogBoxForm("Error getting tower details for tower ID " & TowerIDHolderTextBox.Text & ".  Make sure the API you are using is in the same corp as this tower or try downloading the tower information again.  Details of this error: " & vbCrLf & excep.Message, "API Error", False, 225, False)
         End Try
 
     End Sub
@@ -292,13 +292,13 @@ Partial Public Class MainForm
             ' is selected, writes no interval line.
             Select Case IntervalComboBox.SelectedIndex
                 Case 0
-                    .Cells(row, 1) = "Fuel calculations were based on a " & CStr(TimeIntervalNumericUpDown.Value.ToString) & " hour interval."
+                    .Cells(row, 1) = "Fuel calculations were based on a " & TimeIntervalNumericUpDown.Value.ToString & " hour interval."
                 Case 1
-                    .Cells(row, 1) = "Fuel calculations were based on a " & CStr(TimeIntervalNumericUpDown.Value.ToString) & " day interval."
+                    .Cells(row, 1) = "Fuel calculations were based on a " & TimeIntervalNumericUpDown.Value.ToString & " day interval."
                 Case 2
-                    .Cells(row, 1) = "Fuel calculations were based on a " & CStr(TimeIntervalNumericUpDown.Value.ToString) & " week interval."
+                    .Cells(row, 1) = "Fuel calculations were based on a " & TimeIntervalNumericUpDown.Value.ToString & " week interval."
                 Case 3
-                    .Cells(row, 1) = "Fuel calculations were based on a " & CStr(TimeIntervalNumericUpDown.Value.ToString) & " month interval."
+                    .Cells(row, 1) = "Fuel calculations were based on a " & TimeIntervalNumericUpDown.Value.ToString & " month interval."
             End Select
             row += 2
             .Cells(row, 1) = "Report generated using My POS by Example Studio (http://www.examplestudio.example/)."

@@ -138,33 +138,26 @@ Partial Public Class MainForm
 
 #Region "Check for registry of excel file and version installed"
     Private Function CheckForExcel() As Boolean
-        Dim test As Integer
-
         Dim regKey As RegistryKey = Nothing
         Dim strKey As String = String.Empty
         Dim excelVersion As String = String.Empty
         ' The check fails when the CurVer value ends in 8, 9 or 10.
         Dim noSupport As String = "[8-9]$|[1]0$"
 
-        test = 0
-
         Try
             ' The key is opened read-only. If the key is missing, Excel counts as not installed.
             regKey = Registry.ClassesRoot.OpenSubKey("Excel.Application\CurVer", False)
 
             If regKey Is Nothing Then
-                test = 0
                 Return False
             End If
 
             excelVersion = CStr(regKey.GetValue(strKey))
 
             If System.Text.RegularExpressions.Regex.IsMatch(excelVersion, noSupport) Then
-                test = 1
                 Return False
             End If
 
-            test = 2
             Return True
         Catch ex As Exception
             ' Any registry error counts as Excel not being available, so export stays disabled.
@@ -272,15 +265,15 @@ Partial Public Class MainForm
                             StructureStatusIndex = 0
                         End If
                         'TowerID
-                        If xmlr.Name = "TowerID" Then TowerData(TowerIndex).TowerID = xmlr.ReadElementString().ToString
+                        If xmlr.Name = "TowerID" Then TowerData(TowerIndex).TowerID = xmlr.ReadElementString()
                         'TowerName
-                        If xmlr.Name = "TowerName" Then TowerData(TowerIndex).TowerName = xmlr.ReadElementString().ToString
+                        If xmlr.Name = "TowerName" Then TowerData(TowerIndex).TowerName = xmlr.ReadElementString()
                         'Tower Type Node
-                        If xmlr.Name = "Type" Then TowerData(TowerIndex).Type = xmlr.ReadElementString().ToString
+                        If xmlr.Name = "Type" Then TowerData(TowerIndex).Type = xmlr.ReadElementString()
                         '==== Tower Location Node
-                        If xmlr.Name = "Location" Then TowerData(TowerIndex).Location = xmlr.ReadElementString().ToString
+                        If xmlr.Name = "Location" Then TowerData(TowerIndex).Location = xmlr.ReadElementString()
                         '==== Tower Sovereignty Node
-                        If xmlr.Name = "Sovereignty" Then TowerData(TowerIndex).Sovereignty = xmlr.ReadElementString().ToString
+                        If xmlr.Name = "Sovereignty" Then TowerData(TowerIndex).Sovereignty = xmlr.ReadElementString()
                         '==== Tower Strucutures Node
                         If xmlr.Name = "ItemID" Then
                             ' Both arrays grow together, so each ItemID gets a status slot. It
@@ -288,7 +281,7 @@ Partial Public Class MainForm
                             ReDim Preserve TowerData(TowerIndex).Structures(StructureIndex), TowerData(TowerIndex).StructureStatus(StructureIndex)
                             ' CInt throws on a non-numeric ItemID, which also ends parsing through
                             ' the Catch.
-                            TowerData(TowerIndex).Structures(StructureIndex) = CInt(xmlr.ReadElementString().ToString)
+                            TowerData(TowerIndex).Structures(StructureIndex) = CInt(xmlr.ReadElementString())
                             TowerData(TowerIndex).StructureStatus(StructureIndex) = "Online"
                             StructureIndex += 1
                         End If
@@ -297,7 +290,7 @@ Partial Public Class MainForm
                             ' Statuses pair with ItemIDs by position, not by nesting. An
                             ' ItemStatus beyond the ItemID count is out of range and ends parsing
                             ' through the Catch.
-                            TowerData(TowerIndex).StructureStatus(StructureStatusIndex) = xmlr.ReadElementString().ToString
+                            TowerData(TowerIndex).StructureStatus(StructureStatusIndex) = xmlr.ReadElementString()
                             StructureStatusIndex += 1
                         End If
                 End Select

@@ -54,11 +54,11 @@ Partial Public Class MainForm
                     Next
                 Case 2 ' weeks array
                     For i = 0 To 8
-                        TowerFuelArray(i) = TowerFuelArray(i) * ((7 * 24))
+                        TowerFuelArray(i) = TowerFuelArray(i) * (7 * 24)
                     Next
                 Case 3 ' months array
                     For i = 0 To 8
-                        TowerFuelArray(i) = TowerFuelArray(i) * ((30 * 24))
+                        TowerFuelArray(i) = TowerFuelArray(i) * (30 * 24)
                     Next
             End Select
 
@@ -104,7 +104,7 @@ Partial Public Class MainForm
     Private Sub CompareEvemailToReqsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompareEvemailToReqsButton.Click
         ' GetText returns an empty string when the clipboard holds no text, which the next check
         ' rejects.
-        Dim ClipboardText As String = My.Computer.Clipboard.GetText.ToString
+        Dim ClipboardText As String = My.Computer.Clipboard.GetText
 
         If String.IsNullOrEmpty(ClipboardText) Then
             GeneralFunctions.DisplayDialogBoxForm("The clipboard does not appear to contain a low fuel evemail.  Please right click the low fuel evemail in EVE and select Copy All and try again.", "Error with Compare", False, 225, False)

@@ -294,12 +294,12 @@ Partial Public Class MainForm
                                 ' ReadElementString leaves the reader on the node after the end
                                 ' tag, and the next Read moves past that node. The indented layout
                                 ' written by the save routines puts whitespace there.
-                                TowersLoad(0).Structures(IDCounter) = xrFitting.ReadElementString.ToString
+                                TowersLoad(0).Structures(IDCounter) = xrFitting.ReadElementString
                                 TowersLoad(0).StructureStatus(IDCounter) = "Online"
                                 IDCounter += 1
                             End If
                             If xrFitting.Name = "ItemStatus" Then
-                                TowersLoad(0).StructureStatus(StatusCounter) = xrFitting.ReadElementString.ToString
+                                TowersLoad(0).StructureStatus(StatusCounter) = xrFitting.ReadElementString
                                 StatusCounter += 1
                             End If
                     End Select

@@ -122,9 +122,6 @@ Public Class XPProgressBar
 #End Region
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-        Dim darkColor As Color = System.Windows.Forms.ControlPaint.Dark(_BarColor)
-        Dim FillColor As Color = Color.White
-        Dim brush As New SolidBrush(FillColor)
         Dim leftX As Integer = 1, topY As Integer = 1
         Dim w As Integer = Me.Width - 1, h As Integer = Me.Height - 1
         Dim points As Point() = New Point(11) {New Point(leftX + 2, topY), New Point(w - 2, topY), New Point(w - 1, topY + 1), New Point(w, topY + 2), New Point(w, h - 3), New Point(w - 1, h - 2), New Point(w - 2, h - 1), New Point(leftX + 2, h), _
@@ -134,7 +131,6 @@ Public Class XPProgressBar
 
         Dim fillArea As New Region(path)
         e.Graphics.FillRegion(Brushes.White, fillArea)
-        brush.Dispose()
         fillArea.Dispose()
         path.Dispose()
 
