@@ -1,5 +1,5 @@
 ' Runs each test on one Windows Forms thread, where the program's own MainForm lives, and answers
-' the modal windows that a job opens the way a user would.
+' the modal windows that a menu or button opens the way a user would.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Friend Module Ui
